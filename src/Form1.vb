@@ -31,17 +31,18 @@ Public Class Form1
             message.Body = New TextPart(MimeKit.Text.TextFormat.Html) With {
                 .Text = AlarmSMTPText.Text
             }
-            Dim client = New MailKit.Net.Smtp.SmtpClient()
+            Using client = New MailKit.Net.Smtp.SmtpClient()
 
-            ' The port box allows only 1 to 65532, so the Integer conversion cannot overflow. With
-            ' no option checked nothing connects, and Authenticate throws into the catch.
-            If AlarmSMTPSecurity1.Checked Then client.Connect(AlarmSMTPServer.Text, CType(AlarmSMTPPort.Value, Integer), MailKit.Security.SecureSocketOptions.None)
-            If AlarmSMTPSecurity2.Checked Then client.Connect(AlarmSMTPServer.Text, CType(AlarmSMTPPort.Value, Integer), MailKit.Security.SecureSocketOptions.SslOnConnect)
-            If AlarmSMTPSecurity3.Checked Then client.Connect(AlarmSMTPServer.Text, CType(AlarmSMTPPort.Value, Integer), MailKit.Security.SecureSocketOptions.StartTlsWhenAvailable)
+                ' The port box allows only 1 to 65532, so the Integer conversion cannot overflow. With
+                ' no option checked nothing connects, and Authenticate throws into the catch.
+                If AlarmSMTPSecurity1.Checked Then client.Connect(AlarmSMTPServer.Text, CType(AlarmSMTPPort.Value, Integer), MailKit.Security.SecureSocketOptions.None)
+                If AlarmSMTPSecurity2.Checked Then client.Connect(AlarmSMTPServer.Text, CType(AlarmSMTPPort.Value, Integer), MailKit.Security.SecureSocketOptions.SslOnConnect)
+                If AlarmSMTPSecurity3.Checked Then client.Connect(AlarmSMTPServer.Text, CType(AlarmSMTPPort.Value, Integer), MailKit.Security.SecureSocketOptions.StartTls)
 
-            client.Authenticate(SMTPUsername.Text, SMTPPassword.Text)
-            client.Send(message)
-            client.Disconnect(True)
+                client.Authenticate(SMTPUsername.Text, SMTPPassword.Text)
+                client.Send(message)
+                client.Disconnect(True)
+            End Using
 
             TestMailMessage.ForeColor = Color.Lime
             TestMailMessage.Text = "Test Message Send"

@@ -48,18 +48,11 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub TlsSendsWhenServerOffersNoStartTls()
-        Using form = Send("a@example.org", 3)
-            Assert.Equal("Test Message Send", form.TestMailMessage.Text)
-            Assert.Equal(1, server.ReceivedEmailCount)
-        End Using
-    End Sub
-
     <Theory>
     <InlineData("", 1, "ParseException")>
     <InlineData("a@example.org", 0, "ServiceNotConnectedException")>
     <InlineData("a@example.org", 2, "SslHandshakeException")>
+    <InlineData("a@example.org", 3, "NotSupportedException")>
     Public Sub FailuresShowFaildAndSendNothing(addresses As String, security As Integer, exceptionName As String)
         Using form = Send(addresses, security)
             Assert.Equal("Test Message Faild", form.TestMailMessage.Text)
