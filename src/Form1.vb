@@ -15,10 +15,9 @@ Public Class Form1
         Try
 
             Dim oklist As New InternetAddressList()
-            Dim addresstotest = AlarmSMTPTo.Text
             ' Each part between semicolons must parse as a mailbox; one bad part throws before
             ' anything is sent.
-            Dim splitaddresses As String() = addresstotest.Split(New Char() {";"c})
+            Dim splitaddresses As String() = AlarmSMTPTo.Text.Split(New Char() {";"c})
             For Each addr As String In splitaddresses
                 oklist.Add(MailboxAddress.Parse(addr))
             Next
