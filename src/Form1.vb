@@ -21,8 +21,7 @@ Public Class Form1
             For Each addr As String In splitaddresses
                 oklist.Add(MailboxAddress.Parse(addr))
             Next
-            Dim message As MimeMessage
-            message = New MimeMessage()
+            Dim message As New MimeMessage()
             message.From.Add(MailboxAddress.Parse(AlarmSMTPFrom.Text))
             message.To.AddRange(oklist)
             message.Subject = AlarmSMTPSubject.Text
